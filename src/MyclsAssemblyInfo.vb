@@ -1,0 +1,2 @@
+Public Class MyclsAssemblyInfo
+End Class
