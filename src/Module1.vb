@@ -10,7 +10,7 @@ Module Module1
     ''' <summary>
     ''' Sent with HTCAPTION after ReleaseCapture, a body click acts as a title-bar drag.
     ''' </summary>
-    Public Const WM_NCLBUTTONDOWN As Short = &HA1S
+    Public Const WM_NCLBUTTONDOWN As Short = &HA1
     Public Const HTCAPTION As Short = 2
 
     Public Declare Function ReleaseCapture Lib "user32" () As Integer
